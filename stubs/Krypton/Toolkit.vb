@@ -67,18 +67,24 @@ Public Class KryptonWrapLabel
     Inherits Label
 End Class
 
+''' <summary>
+''' A label drawn as a link that raises LinkClicked when clicked, as the toolkit's link label does.
+''' </summary>
 Public Class KryptonLinkLabel
-    Inherits LinkLabel
+    Inherits KryptonLabel
+
+    Public Event LinkClicked As EventHandler
 
     Public Sub New()
-        AutoSize = True
+        ForeColor = Color.Blue
+        Cursor = Cursors.Hand
+        Font = New Font(Font, FontStyle.Underline)
     End Sub
 
-    Public ReadOnly Property Values() As ControlValues
-        Get
-            Return New ControlValues(Me)
-        End Get
-    End Property
+    Protected Overrides Sub OnClick(ByVal e As EventArgs)
+        MyBase.OnClick(e)
+        RaiseEvent LinkClicked(Me, e)
+    End Sub
 
 End Class
 
