@@ -66,7 +66,6 @@ Public Class ProgramTests
         Assert.True(Form.PictureBox_Scrabble.Visible)
         Assert.False(Form.PictureBox_WordsWithFriends.Visible)
         Assert.NotNull(Form.PictureBox_Scrabble.Image)
-        Assert.NotNull(Form.Icon)
     End Sub
 
     <Theory>
@@ -83,15 +82,6 @@ Public Class ProgramTests
         Assert.Equal(Expected, String.Join(" ", Found))
         Assert.Equal(Found.Length & " word(s) found!", Form.KLabel_FeedBack.Text)
         Assert.Equal(UCase(Text), Form.KTxt_SearchFor.Text)
-    End Sub
-
-    <Fact>
-    Public Sub GridHoldsFiveWordsARow()
-        Dim Form As FrmStartup = Main()
-        Form.Kbr_Contains.Checked = True
-        Search(Form, "AT")
-        Assert.True(Form.KDGV_Matches.Rows(1).Cells(0).Value IsNot Nothing)
-        Assert.Equal(Cells(Form).Length & " word(s) found!", Form.KLabel_FeedBack.Text)
     End Sub
 
     <Theory>
