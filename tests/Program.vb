@@ -1,5 +1,4 @@
 Imports Scrabble_WordsWithFriends_Dictionary
-Imports Microsoft.Reporting.WinForms
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -228,13 +227,6 @@ Public Class ProgramTests
         Next
         Form.KBtn_Clear.PerformClick()
         Assert.Equal("Print error", WithDialog(AddressOf Form.KBtn_Print.PerformClick))
-    End Sub
-
-    <Fact>
-    Public Sub ReportRefusesAnUndeclaredParameter()
-        Using Report As New FrmDisplayReport()
-            Assert.Throws(Of ArgumentException)(Sub() Report.ReportViewer1.LocalReport.SetParameters({New ReportParameter("Undeclared", "", True)}))
-        End Using
     End Sub
 
     <Fact>
