@@ -225,13 +225,17 @@ Public Class FrmStartup
                             ' row. Example: 12 words end on row 2 at index 2, giving 2*5+2 = 12.
                             ' No matches give 0 with one blank row.
                             KLabel_FeedBack.Text = Row * 5 + index0 & " word(s) found!"
+                            rdr.Close()
 
                             Exit Sub
                         End If
                     Next
                 Loop While rdr.HasRows
             Catch ex As Exception
+                MsgBox(ex.Message)
 
+                ProgressBar.Visible = False
+                rdr.Close()
                 Exit Sub
             End Try
 
@@ -456,6 +460,7 @@ Public Class FrmStartup
                             KLabel_FeedBack.Text = Row * 5 + index0 & " word(s) found!"
 
                             Cursor.Current = Cursors.Default
+                            rdr2.Close()
 
                             Exit Sub
                         End If
@@ -466,6 +471,7 @@ Public Class FrmStartup
 
                 Cursor.Current = Cursors.Default
                 ProgressBar.Visible = False
+                rdr2.Close()
                 Exit Sub
             End Try
 
