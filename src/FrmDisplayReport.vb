@@ -66,11 +66,11 @@ Public Class FrmDisplayReport
                 ' Each parameter name must match one declared in the report, or SetParameters
                 ' fails.
                 reportParameters(1) = New ReportParameter("WordLetterMatch", "Word/Letter Match: Exact word match", True)
-            ElseIf FrmStartup.Kbr_BeginsWith.Checked = True Then
+            ElseIf FrmStartup.Krb_BeginsWith.Checked = True Then
                 reportParameters(1) = New ReportParameter("WordLetterMatch", "Word/Letter Match: Begins with", True)
             ElseIf FrmStartup.Krb_EndsWith.Checked = True Then
                 reportParameters(1) = New ReportParameter("WordLetterMatch", "Word/Letter Match: Ends with", True)
-            ElseIf FrmStartup.Kbr_Contains.Checked = True Then
+            ElseIf FrmStartup.Krb_Contains.Checked = True Then
                 reportParameters(1) = New ReportParameter("WordLetterMatch", "Word/Letter Match: Contains", True)
             ElseIf FrmStartup.krb_Anagram.Checked = True Then
                 reportParameters(1) = New ReportParameter("WordLetterMatch", "Word/Letter Match: Anagram", True)

@@ -5,7 +5,7 @@ Public Class FrmHelp
     ''' help.rtf is read from the application folder; if it is missing or not RTF, the message is
     ''' shown and the box stays empty.
     ''' </summary>
-    Private Sub FormHelp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmHelp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Try
 

@@ -29,9 +29,9 @@ Partial Class FrmStartup
         Me.KBtn_Clear = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.KBtn_Exit = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.KRb_Exact = New ComponentFactory.Krypton.Toolkit.KryptonRadioButton()
-        Me.Kbr_BeginsWith = New ComponentFactory.Krypton.Toolkit.KryptonRadioButton()
+        Me.Krb_BeginsWith = New ComponentFactory.Krypton.Toolkit.KryptonRadioButton()
         Me.Krb_EndsWith = New ComponentFactory.Krypton.Toolkit.KryptonRadioButton()
-        Me.Kbr_Contains = New ComponentFactory.Krypton.Toolkit.KryptonRadioButton()
+        Me.Krb_Contains = New ComponentFactory.Krypton.Toolkit.KryptonRadioButton()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.Krb_AnagramPlus = New ComponentFactory.Krypton.Toolkit.KryptonRadioButton()
         Me.krb_Anagram = New ComponentFactory.Krypton.Toolkit.KryptonRadioButton()
@@ -129,13 +129,13 @@ Partial Class FrmStartup
         Me.KRb_Exact.TabIndex = 7
         Me.KRb_Exact.Values.Text = "&Exact"
         '
-        'Kbr_BeginsWith
+        'Krb_BeginsWith
         '
-        Me.Kbr_BeginsWith.Location = New System.Drawing.Point(63, 13)
-        Me.Kbr_BeginsWith.Name = "Kbr_BeginsWith"
-        Me.Kbr_BeginsWith.Size = New System.Drawing.Size(88, 20)
-        Me.Kbr_BeginsWith.TabIndex = 8
-        Me.Kbr_BeginsWith.Values.Text = "&Begins With"
+        Me.Krb_BeginsWith.Location = New System.Drawing.Point(63, 13)
+        Me.Krb_BeginsWith.Name = "Krb_BeginsWith"
+        Me.Krb_BeginsWith.Size = New System.Drawing.Size(88, 20)
+        Me.Krb_BeginsWith.TabIndex = 8
+        Me.Krb_BeginsWith.Values.Text = "&Begins With"
         '
         'Krb_EndsWith
         '
@@ -145,21 +145,21 @@ Partial Class FrmStartup
         Me.Krb_EndsWith.TabIndex = 9
         Me.Krb_EndsWith.Values.Text = "&Ends With"
         '
-        'Kbr_Contains
+        'Krb_Contains
         '
-        Me.Kbr_Contains.Location = New System.Drawing.Point(234, 13)
-        Me.Kbr_Contains.Name = "Kbr_Contains"
-        Me.Kbr_Contains.Size = New System.Drawing.Size(70, 20)
-        Me.Kbr_Contains.TabIndex = 10
-        Me.Kbr_Contains.Values.Text = "&Contains"
+        Me.Krb_Contains.Location = New System.Drawing.Point(234, 13)
+        Me.Krb_Contains.Name = "Krb_Contains"
+        Me.Krb_Contains.Size = New System.Drawing.Size(70, 20)
+        Me.Krb_Contains.TabIndex = 10
+        Me.Krb_Contains.Values.Text = "&Contains"
         '
         'GroupBox1
         '
         Me.GroupBox1.Controls.Add(Me.Krb_AnagramPlus)
         Me.GroupBox1.Controls.Add(Me.krb_Anagram)
-        Me.GroupBox1.Controls.Add(Me.Kbr_Contains)
+        Me.GroupBox1.Controls.Add(Me.Krb_Contains)
         Me.GroupBox1.Controls.Add(Me.Krb_EndsWith)
-        Me.GroupBox1.Controls.Add(Me.Kbr_BeginsWith)
+        Me.GroupBox1.Controls.Add(Me.Krb_BeginsWith)
         Me.GroupBox1.Controls.Add(Me.KRb_Exact)
         Me.GroupBox1.ForeColor = System.Drawing.Color.Blue
         Me.GroupBox1.Location = New System.Drawing.Point(164, 43)
@@ -527,9 +527,9 @@ Partial Class FrmStartup
     Friend WithEvents KBtn_Clear As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents KBtn_Exit As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents KRb_Exact As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
-    Friend WithEvents Kbr_BeginsWith As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents Krb_BeginsWith As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
     Friend WithEvents Krb_EndsWith As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
-    Friend WithEvents Kbr_Contains As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents Krb_Contains As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents Krb_AnagramPlus As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
     Friend WithEvents krb_Anagram As ComponentFactory.Krypton.Toolkit.KryptonRadioButton

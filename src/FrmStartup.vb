@@ -96,26 +96,26 @@ Public Class FrmStartup
                 ' Doubling single quotes keeps a typed apostrophe inside the string literal.
                 WildString = "Like '" & Replace(UCase(Trim(KTxt_SearchFor.Text)), "'", "''") & "'"
             Else
-                If Kbr_BeginsWith.Checked = True Then
+                If Krb_BeginsWith.Checked = True Then
                     WildString = "Like '" & Replace(UCase(Trim(KTxt_SearchFor.Text)), "'", "''") & "%'"
                 Else
                     If Krb_EndsWith.Checked = True Then
                         WildString = "Like '%" & Replace(UCase(Trim(KTxt_SearchFor.Text)), "'", "''") & "'"
                     Else
-                        If Kbr_Contains.Checked = True Then
+                        If Krb_Contains.Checked = True Then
                             WildString = "Like '%" & Replace(UCase(Trim(KTxt_SearchFor.Text)), "'", "''") & "%'"
                         Else
                             If krb_Anagram.Checked = True Then
-                                ' The anagram modes leave through here. Anagram2 builds its own
-                                ' queries, fills the grid and sets ReportSQLStmt, and the length
-                                ' and value filters are not applied.
-                                Anagram2(Trim(KTxt_SearchFor.Text), 1)
+                                ' The anagram modes leave through here. AnagramSearch builds its
+                                ' own queries, fills the grid and sets ReportSQLStmt, and the
+                                ' length and value filters are not applied.
+                                AnagramSearch(Trim(KTxt_SearchFor.Text), 1)
 
                                 Me.Cursor = Cursors.Default
                                 Exit Sub
                             Else
                                 If Krb_AnagramPlus.Checked = True Then
-                                    Anagram2(Trim(KTxt_SearchFor.Text), 2)
+                                    AnagramSearch(Trim(KTxt_SearchFor.Text), 2)
 
                                     Me.Cursor = Cursors.Default
                                     Exit Sub
@@ -279,7 +279,7 @@ Public Class FrmStartup
     ''' Flag 2 keeps words no longer than the input that can be spelled from its letters. Matches
     ''' are staged in the Anagram_Match table and read back in the chosen sort order.
     ''' </summary>
-    Private Sub Anagram2(ByRef WordToCheck As String, ByRef Flag As Integer)
+    Private Sub AnagramSearch(ByRef WordToCheck As String, ByRef Flag As Integer)
 
         Dim Cmd As OleDbCommand
         Dim Cmd2 As OleDbCommand
@@ -610,10 +610,10 @@ Public Class FrmStartup
 
     End Sub
 
-    Private Sub Kbr_BeginsWith_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kbr_BeginsWith.CheckedChanged
+    Private Sub Krb_BeginsWith_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Krb_BeginsWith.CheckedChanged
 
         Try
-            If Kbr_BeginsWith.Checked = True Then
+            If Krb_BeginsWith.Checked = True Then
                 GroupBox_Filter.Enabled = True
             End If
 
@@ -639,10 +639,10 @@ Public Class FrmStartup
 
     End Sub
 
-    Private Sub Kbr_Contains_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Kbr_Contains.CheckedChanged
+    Private Sub Krb_Contains_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Krb_Contains.CheckedChanged
 
         Try
-            If Kbr_Contains.Checked = True Then
+            If Krb_Contains.Checked = True Then
                 GroupBox_Filter.Enabled = True
             End If
 
@@ -661,8 +661,8 @@ Public Class FrmStartup
                 KCbo_WordValue.Text = "ALL"
                 Kcbo_WordLengthCondition.Text = "Equal"
                 Kcbo_WordValueCondition.Text = "Equal"
-                ' Anagram2 ignores the filters, so they are reset to ALL/Equal and the group is
-                ' disabled. Choosing any of the four LIKE modes enables it again.
+                ' AnagramSearch ignores the filters, so they are reset to ALL/Equal and the
+                ' group is disabled. Choosing any of the four LIKE modes enables it again.
                 GroupBox_Filter.Enabled = False
             End If
 
@@ -741,7 +741,7 @@ Public Class FrmStartup
 
     End Sub
 
-    Private Sub KryptonLinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonLinkLabel_OnlineSupport.LinkClicked
+    Private Sub KryptonLinkLabel_OnlineSupport_LinkClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles KryptonLinkLabel_OnlineSupport.LinkClicked
 
         Try
 
@@ -759,7 +759,7 @@ Public Class FrmStartup
     End Sub
 
 
-    Private Sub KDGV_Matches_CellContentClick_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles KDGV_Matches.CellContentClick
+    Private Sub KDGV_Matches_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles KDGV_Matches.CellContentClick
 
         Try
 

@@ -70,9 +70,9 @@ Public Class ProgramTests
     <Theory>
     <InlineData("KRb_Exact", "c?t", "CAT-5 COT-5 CUT-5")>
     <InlineData("KRb_Exact", "CAT*", "CAT-5 CATER-7 CATERED-10 CATERS-8 CATS-6")>
-    <InlineData("Kbr_BeginsWith", "CATER", "CATER-7 CATERED-10 CATERS-8")>
+    <InlineData("Krb_BeginsWith", "CATER", "CATER-7 CATERED-10 CATERS-8")>
     <InlineData("Krb_EndsWith", "RING", "RING-5 STRING-7")>
-    <InlineData("Kbr_Contains", "RAC", "CHARACTERISTICS-24 TRACE-7")>
+    <InlineData("Krb_Contains", "RAC", "CHARACTERISTICS-24 TRACE-7")>
     <InlineData("KRb_Exact", "ZZZ", "")>
     Public Sub PatternSearchFindsTheMatchingWords(ByVal Mode As String, ByVal Text As String, ByVal Expected As String)
         Dim Form As FrmStartup = Main()
@@ -92,7 +92,7 @@ Public Class ProgramTests
     <InlineData("Equal", "ALL", "Greater Than", "5", "CATER-7 CATERED-10 CATERS-8 CATS-6 SCAT-6")>
     Public Sub FiltersKeepOnlyMatchingWords(ByVal LengthCondition As String, ByVal Length As String, ByVal ValueCondition As String, ByVal Value As String, ByVal Expected As String)
         Dim Form As FrmStartup = Main()
-        Form.Kbr_Contains.Checked = True
+        Form.Krb_Contains.Checked = True
         Form.Kcbo_WordLengthCondition.Text = LengthCondition
         Form.KCbo_LengthValue.Text = Length
         Form.Kcbo_WordValueCondition.Text = ValueCondition
@@ -103,7 +103,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub WordValueSortPutsTheHighestFirst()
         Dim Form As FrmStartup = Main()
-        Form.Kbr_Contains.Checked = True
+        Form.Krb_Contains.Checked = True
         Form.Krb_WordValue.Checked = True
         Dim Found As String() = Search(Form, "CAT")
         Assert.Equal({"CATERED-10", "CATERS-8", "CATER-7"}, Found.Take(3))
@@ -189,7 +189,7 @@ Public Class ProgramTests
         Dim Form As FrmStartup = Main()
         Form.Krb_ENABLE.Checked = True
         Form.Krb_WordValue.Checked = True
-        Form.Kbr_Contains.Checked = True
+        Form.Krb_Contains.Checked = True
         Form.KCbo_WordValue.Text = "10"
         Form.Kcbo_WordValueCondition.Text = "Greater Than"
         Search(Form, "AT")
