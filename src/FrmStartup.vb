@@ -49,11 +49,10 @@ Public Class FrmStartup
         Dim index0 As Integer
         Dim WordValueFilter As String
         Dim WordLengthFilter As String
-        Dim Temp As String
 
         Try
-            ' Results live on tab 0, so a search leaves the Meaning tab.
-            Me.TabControl.SelectTab(0)
+            ' Results live on the word list tab, so a search leaves the Meaning tab.
+            Me.TabControl.SelectTab(TabPage_WordList)
             KLabel_FeedBack.Text = ""
             KDGV_Matches.Rows.Clear()
             ' The trimmed, upper-cased text is written back so the box shows exactly what is
@@ -79,7 +78,6 @@ Public Class FrmStartup
             SqlStmt1 = ""
             SqlStmt2 = ""
             WildString = ""
-            Temp = ""
             SortString = ""
             WordValueFilter = ""
             WordLengthFilter = ""
@@ -146,8 +144,7 @@ Public Class FrmStartup
                 ' number is spliced into the SQL. Example: Greater Than with 10 gives " AND
                 ' (WordValue) >10". A condition text outside the three cases leaves the filter
                 ' empty.
-                Temp = Kcbo_WordValueCondition.Text
-                Select Case Temp
+                Select Case Kcbo_WordValueCondition.Text
                     Case "Equal"
                         WordValueFilter = " AND (WordValue) =" & Val(KCbo_WordValue.Text)
                     Case "Less Than"
@@ -163,8 +160,7 @@ Public Class FrmStartup
             If KCbo_LengthValue.Text <> "ALL" Then
                 ' This uses the same scheme as the value filter; the length list runs from 1 to
                 ' 15.
-                Temp = Kcbo_WordLengthCondition.Text
-                Select Case Temp
+                Select Case Kcbo_WordLengthCondition.Text
                     Case "Equal"
                         WordLengthFilter = " AND (WordLength) =" & Val(KCbo_LengthValue.Text)
                     Case "Less Than"
@@ -780,8 +776,8 @@ Public Class FrmStartup
 
             Cursor.Current = Cursors.WaitCursor
             Me.WebBrowser.Navigate("http://en.wiktionary.org/wiki/" & Word)
-            ' Tab 1 shows the meaning page; a new search switches back to tab 0.
-            Me.TabControl.SelectTab(1)
+            ' The Meaning tab shows the page; a new search switches back to the word list tab.
+            Me.TabControl.SelectTab(TabPage_WordMeaning)
             Cursor.Current = Cursors.Default
 
         Catch ex As Exception
